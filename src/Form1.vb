@@ -155,7 +155,8 @@ Public Class Form1
     ''' Closing this form ends the whole application, not just this window.
     ''' </summary>
     Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles MyBase.FormClosing
-        Application.Exit()
+        ' Application.Exit closes this form again; under Mono that re-entry would recurse without end.
+        If e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
 
     End Sub
 
