@@ -1089,7 +1089,7 @@ Public Class Form1
                 CheckBox8.Checked = False
                 CheckBox9.Checked = False
                 CheckBox10.Checked = False
-
+                CheckBox11.Checked = False
                 CheckBox12.Checked = False
                 CheckBox13.Checked = False
                 CheckBox14.Checked = False
