@@ -231,8 +231,8 @@ Public Class Form1
         FolderBrowserDialog2.Description = "Uninstall Software, Click on the Program Folder that you want to uninstall and click OK"
         FolderBrowserDialog2.ShowNewFolderButton = False
         ' RootFolder limits the browse tree to Program Files, so the user can only pick folders
-        ' under it.
-        FolderBrowserDialog2.RootFolder = Environment.SpecialFolder.ProgramFiles
+        ' under it. Where the system has no such folder, the dialog opens at its default root.
+        If Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles) <> "" Then FolderBrowserDialog2.RootFolder = Environment.SpecialFolder.ProgramFiles
         FolderBrowserDialog2.ShowDialog()
         Try
             If MsgBox("WARNING! THIS WILL UNINSTALL THE PROGRAM: " & FolderBrowserDialog2.SelectedPath & ". Are you sure you want to continue?", MsgBoxStyle.YesNo, "Uninstall Program?") = MsgBoxResult.Yes Then
@@ -904,8 +904,9 @@ Public Class Form1
     Private Sub Button13_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button13.Click
         FolderBrowserDialog3.Description = "Take off Software at startup, Click on the Program Folder that you want to uninstall and click OK"
         FolderBrowserDialog3.ShowNewFolderButton = False
-        ' The browse tree is rooted at the current user's Startup folder.
-        FolderBrowserDialog3.RootFolder = Environment.SpecialFolder.Startup
+        ' The browse tree is rooted at the current user's Startup folder, where the system has
+        ' one; otherwise the dialog opens at its default root.
+        If Environment.GetFolderPath(Environment.SpecialFolder.Startup) <> "" Then FolderBrowserDialog3.RootFolder = Environment.SpecialFolder.Startup
         FolderBrowserDialog3.ShowDialog()
         Try
             If MsgBox("WARNING! THIS WILL DELETE  THE STARTUP ENTRY: " & FolderBrowserDialog3.SelectedPath & ". Are you sure you want to continue?", MsgBoxStyle.YesNo, "Delete startup entry?") = MsgBoxResult.Yes Then
