@@ -34,10 +34,10 @@ Friend Class Session
     End Sub
 
     ''' <summary>Writes a file (and its folders) under the working folder; returns its full path.</summary>
-    Public Function MakeFile(ByVal name As String, Optional ByVal text As String = "private data") As String
+    Public Function MakeFile(ByVal name As String) As String
         Dim full = Path.Combine(Folder, name)
         Directory.CreateDirectory(Path.GetDirectoryName(full))
-        File.WriteAllText(full, text)
+        File.WriteAllText(full, "private data")
         Return full
     End Function
 
