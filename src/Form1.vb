@@ -631,11 +631,11 @@ Public Class Form1
             End Try
 
             Try
-                List2.Items.AddRange(Directory.GetDirectories("C:\Users", "Cache\", SearchOption.AllDirectories))
+                List2.Items.AddRange(Directory.GetDirectories("C:\Users", "Cache", SearchOption.AllDirectories))
             Catch
             End Try
             Try
-                List2.Items.AddRange(Directory.GetDirectories("C:\Documents and Settings", "Cache\", SearchOption.AllDirectories))
+                List2.Items.AddRange(Directory.GetDirectories("C:\Documents and Settings", "Cache", SearchOption.AllDirectories))
             Catch
             End Try
 

@@ -10,13 +10,15 @@ Public Class CleanerTests
                 run.MakeFile("C:\Users/bob/AppData/Temporary Internet Files/Content/page.htm"),
                 run.MakeFile("C:\Users/bob/AppData/Temporary Internet Files/top.gif"),
                 run.MakeFile("C:\Documents and Settings/al/Mozilla/Places.sqlite"),
-                run.MakeFile("C:\Users/bob/Mozilla/search.sqlite")}
+                run.MakeFile("C:\Users/bob/Mozilla/search.sqlite"),
+                run.MakeFile("C:\Users/bob/Mozilla/Profiles/x.default/Cache/ABC123")}
             Dim unticked = {
                 run.MakeFile("C:\Users/bob/Cookies/bob@site.txt"),
                 run.MakeFile("C:\Users/bob/Mozilla/formhistory.sqlite")}
             run.ClickTile(run.Form.Panel3)
             run.Form.CheckBox1.Checked = True
             run.Form.CheckBox11.Checked = True
+            run.Form.CheckBox13.Checked = True
             run.Form.Button4.PerformClick()
             Assert.Equal(listed.OrderBy(Function(p) p), run.Listed().Select(AddressOf Path.GetFullPath))
             run.Form.Button11.PerformClick()
