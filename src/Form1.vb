@@ -290,54 +290,53 @@ Public Class Form1
             If MsgBox("WARNING! THIS WILL PERMANANTLY DELETE: " & OpenFileDialog1.FileName & ". Are you sure you want to continue?", MsgBoxStyle.YesNo, "Delete File?") = MsgBoxResult.Yes Then
 
 
-                ' Each CopyFile replaces the picked file's content with the content of one HD
-                ' source file. The True overwrite flag is required because the target already
-                ' exists; without it the first copy throws.
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD1.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD2.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD3.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD4.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD5.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD6.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD7.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD8.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD9.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD10.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD11.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD12.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD13.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD14.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD15.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD16.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD17.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD18.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD19.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD20.txt.txt", OpenFileDialog1.FileName, True)
+                ' Each Overwrite writes the content of one HD source file over the picked file's
+                ' own bytes, in place.
+                Overwrite("C:\Program Files\Uninstall Master X2\HD.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD1.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD2.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD3.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD4.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD5.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD6.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD7.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD8.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD9.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD10.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD11.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD12.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD13.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD14.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD15.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD16.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD17.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD18.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD19.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD20.txt.txt", OpenFileDialog1.FileName)
 
                 ' The same 21 sources (HD and HD1 to HD20) are copied a second time. 21 copies × 2
                 ' rounds = 42 overwrites, the count shown in the message below and in Label6.
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD1.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD2.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD3.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD4.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD5.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD6.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD7.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD8.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD9.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD10.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD11.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD12.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD13.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD14.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD15.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD16.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD17.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD18.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD19.txt.txt", OpenFileDialog1.FileName, True)
-                My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD20.txt.txt", OpenFileDialog1.FileName, True)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD1.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD2.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD3.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD4.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD5.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD6.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD7.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD8.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD9.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD10.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD11.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD12.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD13.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD14.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD15.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD16.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD17.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD18.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD19.txt.txt", OpenFileDialog1.FileName)
+                Overwrite("C:\Program Files\Uninstall Master X2\HD20.txt.txt", OpenFileDialog1.FileName)
 
                 ' This message appears only after all 42 copies succeeded. Any failed copy jumps
                 ' straight to the catch.
@@ -381,25 +380,30 @@ Public Class Form1
     ''' fires ListBox1_SelectedIndexChanged, which does the actual overwrite, delete and rescan.
     ''' </summary>
     Private Sub Delete_list()
-
+        Deleting = True
         Do
             Try
 
                 ' After the handler rescans, List1 has no selection (index -1), so -1 + 1 = 0
-                ' selects the first item of the fresh list each time. The loop therefore always
-                ' works on the head of a list that shrinks by one deleted file per pass.
+                ' selects the first item of the fresh list each time. A file that fails keeps its
+                ' place, and the next step moves on to the file after it.
                 List1.SelectedIndex = List1.SelectedIndex + 1
 
 
             Catch ex As Exception
                 ' Setting an index the list does not have throws. That happens once the rescan
-                ' returns an empty list, which is the only way this loop ends.
+                ' returns an empty list, or once every file still listed has failed.
                 Exit Do
             End Try
         Loop
-
+        Deleting = False
+        If List1.Items.Count > 0 Then MsgBox("HD Sercure Deletion Failed", MsgBoxStyle.Critical)
 
     End Sub
+
+    ' True while Delete_list runs, so that a file that fails is reported once when the list is
+    ' done, not again on each retry after a rescan.
+    Private Deleting As Boolean
 
     ''' <summary>
     ''' Selecting a List1 item deletes that file at once, with no confirmation. This is what lets
@@ -424,7 +428,7 @@ Public Class Form1
             TextBox1.Clear()
 
         Catch ex As Exception
-
+            If Not Deleting Then MsgBox("HD Sercure Deletion Failed", MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -433,52 +437,95 @@ Public Class Form1
     ''' then deletes it. Exceptions are not caught here; they propagate to the caller.
     ''' </summary>
     Private Sub HD_Delete_File()
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD1.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD2.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD3.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD4.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD5.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD6.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD7.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD8.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD9.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD10.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD11.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD12.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD13.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD14.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD15.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD16.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD17.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD18.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD19.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD20.txt.txt", TextBox1.Text, True)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD1.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD2.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD3.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD4.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD5.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD6.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD7.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD8.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD9.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD10.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD11.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD12.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD13.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD14.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD15.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD16.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD17.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD18.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD19.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD20.txt.txt", TextBox1.Text)
 
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD1.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD2.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD3.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD4.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD5.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD6.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD7.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD8.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD9.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD10.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD11.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD12.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD13.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD14.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD15.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD16.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD17.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD18.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD19.txt.txt", TextBox1.Text, True)
-        My.Computer.FileSystem.CopyFile("C:\Program Files\Uninstall Master X2\HD20.txt.txt", TextBox1.Text, True)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD1.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD2.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD3.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD4.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD5.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD6.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD7.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD8.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD9.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD10.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD11.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD12.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD13.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD14.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD15.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD16.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD17.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD18.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD19.txt.txt", TextBox1.Text)
+        Overwrite("C:\Program Files\Uninstall Master X2\HD20.txt.txt", TextBox1.Text)
         ' Runs only if all 42 copies succeeded.
         My.Computer.FileSystem.DeleteFile(TextBox1.Text)
     End Sub
+
+    ''' <summary>
+    ''' One overwrite pass: writes the source file's content over the target from its start, again
+    ''' and again until the target's whole length is covered, without truncating it. A copy over
+    ''' the file would free its old clusters with the data still on them.
+    ''' </summary>
+    Private Sub Overwrite(ByVal source As String, ByVal target As String)
+        Dim content As Byte() = File.ReadAllBytes(source)
+        Using stream As New FileStream(target, FileMode.Open, FileAccess.Write)
+            Dim length As Long = stream.Length
+            Do
+                stream.Write(content, 0, content.Length)
+            Loop While stream.Position < length
+            stream.Flush(True)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Directory.GetDirectories and GetFiles with AllDirectories throw at the first folder that may
+    ''' not be read (such as the access-denied junctions under C:\Users) and return nothing. These
+    ''' search folder by folder and skip the folders that may not be read.
+    ''' </summary>
+    Private Function SearchDirectories(ByVal path As String, ByVal pattern As String) As String()
+        Dim found As New List(Of String)(Directory.GetDirectories(path, pattern))
+        For Each folder In Directory.GetDirectories(path)
+            Try
+                found.AddRange(SearchDirectories(folder, pattern))
+            Catch
+            End Try
+        Next
+        Return found.ToArray()
+    End Function
+
+    Private Function SearchFiles(ByVal path As String, ByVal pattern As String) As String()
+        Dim found As New List(Of String)(Directory.GetFiles(path, pattern))
+        For Each folder In SearchDirectories(path, "*")
+            Try
+                found.AddRange(Directory.GetFiles(folder, pattern))
+            Catch
+            End Try
+        Next
+        Return found.ToArray()
+    End Function
 
     ''' <summary>
     ''' Rebuilds the cleaner lists from the checked boxes. List1 collects file paths, and List2
@@ -491,130 +538,130 @@ Public Class Form1
         List1.Items.Clear()
         List2.Items.Clear()
         List3.Items.Clear()
-        ' Each root is searched in its own Try. With AllDirectories, one unreadable subfolder
-        ' makes GetFiles or GetDirectories throw and return nothing for that whole root. Separate
-        ' Try blocks keep one failure from dropping the other searches.
+        ' Each root is searched in its own Try. A missing or unreadable root makes SearchFiles or
+        ' SearchDirectories throw, and separate Try blocks keep one failure from dropping the
+        ' other searches.
         If CheckBox1.Checked = True Then
             Try
                 ' C:\Users covers the newer profile layout, and C:\Documents and Settings the
                 ' older one. Whichever root is missing or unreadable just throws into its empty
                 ' Catch.
-                List2.Items.AddRange(Directory.GetDirectories("C:\Users", "Temporary Internet Files", SearchOption.AllDirectories))
+                List2.Items.AddRange(SearchDirectories("C:\Users", "Temporary Internet Files"))
             Catch ex As Exception
 
             End Try
             Try
-                List2.Items.AddRange(Directory.GetDirectories("C:\Documents and Settings", "Temporary Internet Files", SearchOption.AllDirectories))
+                List2.Items.AddRange(SearchDirectories("C:\Documents and Settings", "Temporary Internet Files"))
             Catch
             End Try
         End If
         If CheckBox2.Checked = True Then
             Try
-                List2.Items.AddRange(Directory.GetDirectories("C:\Users", "Cookies", SearchOption.AllDirectories))
+                List2.Items.AddRange(SearchDirectories("C:\Users", "Cookies"))
 
             Catch
             End Try
             Try
-                List2.Items.AddRange(Directory.GetDirectories("C:\Documents and Settings", "Cookies", SearchOption.AllDirectories))
+                List2.Items.AddRange(SearchDirectories("C:\Documents and Settings", "Cookies"))
             Catch
             End Try
         End If
 
         If CheckBox5.Checked = True Then
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\Users", "Index.DAT", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\Users", "Index.DAT"))
             Catch
             End Try
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\Documents and Settings", "Index.DAT", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\Documents and Settings", "Index.DAT"))
             Catch
             End Try
         End If
         If CheckBox11.Checked = True Then
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\Users", "Places.sqlite", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\Users", "Places.sqlite"))
             Catch
             End Try
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\Documents and Settings", "Places.sqlite", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\Documents and Settings", "Places.sqlite"))
             Catch
             End Try
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\Users", "search.sqlite", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\Users", "search.sqlite"))
             Catch
             End Try
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\Documents and Settings", "search.sqlite", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\Documents and Settings", "search.sqlite"))
             Catch
             End Try
         End If
         If CheckBox17.Checked = True Then
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\Users", "Content-prefs.sqlite", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\Users", "Content-prefs.sqlite"))
             Catch
             End Try
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\Documents and Settings", "Content-prefs.sqlite", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\Documents and Settings", "Content-prefs.sqlite"))
             Catch
             End Try
         End If
         If CheckBox9.Checked = True Then
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\Users", "Downloads.sqlite", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\Users", "Downloads.sqlite"))
             Catch
             End Try
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\Documents and Settings", "Downloads.sqlite", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\Documents and Settings", "Downloads.sqlite"))
             Catch
             End Try
         End If
         If CheckBox15.Checked = True Then
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\Users", "Webappstore.sqlite", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\Users", "Webappstore.sqlite"))
             Catch
             End Try
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\Documents and Settings", "Webappstore.sqlite", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\Documents and Settings", "Webappstore.sqlite"))
             Catch
             End Try
         End If
         If CheckBox16.Checked = True Then
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\Users", "*.src", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\Users", "*.src"))
             Catch
             End Try
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\Documents and Settings", "*.src", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\Documents and Settings", "*.src"))
             Catch
             End Try
         End If
         If CheckBox14.Checked = True Then
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\Users", "Permissions.sqlite", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\Users", "Permissions.sqlite"))
             Catch
             End Try
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\Documents and Settings", "Permissions.sqlite", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\Documents and Settings", "Permissions.sqlite"))
             Catch
             End Try
         End If
         If CheckBox8.Checked = True Then
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\Users", "Cookies.sqlite", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\Users", "Cookies.sqlite"))
             Catch
             End Try
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\Documents and Settings", "Cookies.sqlite", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\Documents and Settings", "Cookies.sqlite"))
             Catch
             End Try
         End If
         If CheckBox10.Checked = True Then
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\Users", "Extensions.cache", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\Users", "Extensions.cache"))
             Catch
             End Try
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\Documents and Settings", "Extensions.cache", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\Documents and Settings", "Extensions.cache"))
             Catch
             End Try
         End If
@@ -622,112 +669,112 @@ Public Class Form1
         ' can appear twice in List1.
         If CheckBox13.Checked = True Then
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\Users", "*.cache", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\Users", "*.cache"))
             Catch
             End Try
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\Documents and Settings", "*.cache", SearchOption.AllDirectories))
-            Catch
-            End Try
-
-            Try
-                List2.Items.AddRange(Directory.GetDirectories("C:\Users", "Cache", SearchOption.AllDirectories))
-            Catch
-            End Try
-            Try
-                List2.Items.AddRange(Directory.GetDirectories("C:\Documents and Settings", "Cache", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\Documents and Settings", "*.cache"))
             Catch
             End Try
 
             Try
-                List2.Items.AddRange(Directory.GetDirectories("C:\Users", "Cache(1)", SearchOption.AllDirectories))
+                List2.Items.AddRange(SearchDirectories("C:\Users", "Cache"))
             Catch
             End Try
             Try
-                List2.Items.AddRange(Directory.GetDirectories("C:\Documents and Settings", "Cache(1)", SearchOption.AllDirectories))
+                List2.Items.AddRange(SearchDirectories("C:\Documents and Settings", "Cache"))
+            Catch
+            End Try
+
+            Try
+                List2.Items.AddRange(SearchDirectories("C:\Users", "Cache(1)"))
+            Catch
+            End Try
+            Try
+                List2.Items.AddRange(SearchDirectories("C:\Documents and Settings", "Cache(1)"))
             Catch
             End Try
 
 
             Try
-                List2.Items.AddRange(Directory.GetDirectories("C:\Users", "Cache(2)", SearchOption.AllDirectories))
+                List2.Items.AddRange(SearchDirectories("C:\Users", "Cache(2)"))
             Catch
             End Try
             Try
-                List2.Items.AddRange(Directory.GetDirectories("C:\Documents and Settings", "Cache(2)", SearchOption.AllDirectories))
+                List2.Items.AddRange(SearchDirectories("C:\Documents and Settings", "Cache(2)"))
             Catch
             End Try
             Try
-                List2.Items.AddRange(Directory.GetDirectories("C:\Users", "Cache(3)", SearchOption.AllDirectories))
+                List2.Items.AddRange(SearchDirectories("C:\Users", "Cache(3)"))
             Catch
             End Try
             Try
-                List2.Items.AddRange(Directory.GetDirectories("C:\Documents and Settings", "Cache(3)", SearchOption.AllDirectories))
+                List2.Items.AddRange(SearchDirectories("C:\Documents and Settings", "Cache(3)"))
             Catch
             End Try
             Try
-                List2.Items.AddRange(Directory.GetDirectories("C:\Users", "Cache(4)", SearchOption.AllDirectories))
+                List2.Items.AddRange(SearchDirectories("C:\Users", "Cache(4)"))
             Catch
             End Try
             Try
-                List2.Items.AddRange(Directory.GetDirectories("C:\Documents and Settings", "Cache(4)", SearchOption.AllDirectories))
+                List2.Items.AddRange(SearchDirectories("C:\Documents and Settings", "Cache(4)"))
             Catch
             End Try
             Try
-                List2.Items.AddRange(Directory.GetDirectories("C:\Users", "Cache(5)", SearchOption.AllDirectories))
+                List2.Items.AddRange(SearchDirectories("C:\Users", "Cache(5)"))
             Catch
             End Try
             Try
-                List2.Items.AddRange(Directory.GetDirectories("C:\Documents and Settings", "Cache(5)", SearchOption.AllDirectories))
+                List2.Items.AddRange(SearchDirectories("C:\Documents and Settings", "Cache(5)"))
             Catch
             End Try
         End If
         If CheckBox12.Checked = True Then
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\Users", "formhistory.sqlite", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\Users", "formhistory.sqlite"))
             Catch
             End Try
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\Documents and Settings", "formhistory.sqlite", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\Documents and Settings", "formhistory.sqlite"))
             Catch
             End Try
         End If
         '_______________________________________________________________________________________________
         If CheckBox19.Checked = True Then
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\Users", "Global.Dat", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\Users", "Global.Dat"))
             Catch
             End Try
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\Documents and Settings", "Global.Dat", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\Documents and Settings", "Global.Dat"))
             Catch
             End Try
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\Users", "Vlink4.Dat", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\Users", "Vlink4.Dat"))
             Catch
             End Try
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\Documents and Settings", "Vlink4.Dat", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\Documents and Settings", "Vlink4.Dat"))
             Catch
             End Try
         End If
         If CheckBox20.Checked = True Then
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\Users", "autosave.win", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\Users", "autosave.win"))
             Catch
             End Try
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\Documents and Settings", "autosave.win", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\Documents and Settings", "autosave.win"))
             Catch
             End Try
         End If
         If CheckBox21.Checked = True Then
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\Users", "Download.Dat", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\Users", "Download.Dat"))
             Catch
             End Try
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\Documents and Settings", "Download.Dat", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\Documents and Settings", "Download.Dat"))
             Catch
             End Try
         End If
@@ -735,28 +782,28 @@ Public Class Form1
         ' profiles.
         If CheckBox22.Checked = True Then
             Try
-                List2.Items.AddRange(Directory.GetDirectories("C:\Program Files\Opera", "cache4", SearchOption.AllDirectories))
+                List2.Items.AddRange(SearchDirectories("C:\Program Files\Opera", "cache4"))
             Catch
             End Try
         End If
         If CheckBox23.Checked = True Then
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\Users", "Cookies4.Dat", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\Users", "Cookies4.Dat"))
             Catch
             End Try
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\Documents and Settings", "Cookies4.Dat", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\Documents and Settings", "Cookies4.Dat"))
             Catch
             End Try
         End If
         '______________________________________________________________________________________________________________________________
         If CheckBox24.Checked = True Then
             Try
-                List2.Items.AddRange(Directory.GetDirectories("C:\Users", "Recent", SearchOption.AllDirectories))
+                List2.Items.AddRange(SearchDirectories("C:\Users", "Recent"))
             Catch
             End Try
             Try
-                List2.Items.AddRange(Directory.GetDirectories("C:\Documents and Settings", "Recent", SearchOption.AllDirectories))
+                List2.Items.AddRange(SearchDirectories("C:\Documents and Settings", "Recent"))
             Catch
             End Try
 
@@ -766,7 +813,7 @@ Public Class Form1
             ' This search and the Temp, log, dump and tmp searches below start at C:\. They walk
             ' the whole system drive, and the scan time grows with it.
             Try
-                List2.Items.AddRange(Directory.GetDirectories("C:\", "cache", SearchOption.AllDirectories))
+                List2.Items.AddRange(SearchDirectories("C:\", "cache"))
 
             Catch
             End Try
@@ -775,54 +822,54 @@ Public Class Form1
         'Flash Cleaner
         If CheckBox34.Checked = True Then
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\Users", "*.sol", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\Users", "*.sol"))
             Catch
             End Try
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\Documents and Settings", "*.sol", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\Documents and Settings", "*.sol"))
             Catch
             End Try
         End If
         If CheckBox35.Checked = True Then
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\Users", "*.qtch", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\Users", "*.qtch"))
             Catch
             End Try
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\Documents and Settings", "*qtch", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\Documents and Settings", "*.qtch"))
             Catch
             End Try
         End If
         If CheckBox26.Checked = True Then
             Try
-                List2.Items.AddRange(Directory.GetDirectories("C:\", "Temp", SearchOption.AllDirectories))
+                List2.Items.AddRange(SearchDirectories("C:\", "Temp"))
             Catch
             End Try
         End If
         If CheckBox31.Checked = True Then
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\", "*.Log", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\", "*.Log"))
             Catch
             End Try
         End If
         If CheckBox30.Checked = True Then
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\", "*.Dmp", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\", "*.Dmp"))
             Catch
             End Try
         End If
         If CheckBox27.Checked = True Then
             Try
-                List1.Items.AddRange(Directory.GetFiles("C:\", "*.Tmp", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles("C:\", "*.Tmp"))
             Catch
             End Try
         End If
         '_____________________________________________________________________________________________________________________________________
         Try
             ' Files of the folder last picked in FolderBrowserDialog1 are always added, whatever
-            ' is checked. Button7_Click relies on this to list the folder it is about to wipe. The
-            ' cleaner scans include it too once a folder has been picked.
-            List1.Items.AddRange(Directory.GetFiles(FolderBrowserDialog1.SelectedPath, "*.*", SearchOption.AllDirectories))
+            ' is checked. Button7_Click relies on this to list the folder it is about to wipe, and
+            ' clears the pick when the user declines, so that no later scan lists that folder.
+            List1.Items.AddRange(SearchFiles(FolderBrowserDialog1.SelectedPath, "*.*"))
         Catch
         End Try
 
@@ -856,7 +903,7 @@ Public Class Form1
                 ' TextBox1 is used as scratch space for the directory path.
                 ' ListBox1_SelectedIndexChanged overwrites and clears it around each deletion.
                 TextBox1.Text = List2.SelectedItem
-                List1.Items.AddRange(Directory.GetFiles(TextBox1.Text, "*.*", SearchOption.AllDirectories))
+                List1.Items.AddRange(SearchFiles(TextBox1.Text, "*.*"))
             Catch ex As Exception
 
             End Try
@@ -1129,8 +1176,8 @@ Public Class Form1
                 Button10.Visible = False
                 MsgBox("Hyper Delete secure delete Algorithm worked at 42 passes for each file inside the folder, now moving on to final deletion of the folder")
                 ' Removes the emptied subfolders and any files left behind. Those files are
-                ' deleted without being overwritten. If this call throws, the outer catch ends the
-                ' method silently.
+                ' deleted without being overwritten. If this call throws, the outer catch reports
+                ' the failure.
                 My.Computer.FileSystem.DeleteDirectory(FolderBrowserDialog1.SelectedPath, FileIO.DeleteDirectoryOption.DeleteAllContents)
                 ' Both outcomes of this second delete show the same success message.
                 Try
@@ -1144,6 +1191,7 @@ Public Class Form1
                 Button10.Visible = False
 
             Else : MsgBox("Folder Deletion Cancelled")
+                FolderBrowserDialog1.SelectedPath = ""
                 'Hide Options
                 Me.BackgroundImage = My.Resources.menu
                 TabControl1.Visible = False
@@ -1167,7 +1215,7 @@ Public Class Form1
 
             End If
         Catch ex As Exception
-
+            MsgBox("HD Sercure Deletion Failed", MsgBoxStyle.Critical)
         End Try
     End Sub
 

@@ -20,6 +20,21 @@ Public Class DeleteFileTests
     End Sub
 
     <Fact>
+    Public Sub EveryByteOfTheFileIsOverwrittenInPlace()
+        Using run As New Session()
+            Dim target = run.MakeFile("secret.txt")
+            File.WriteAllText(target, String.Concat(Enumerable.Repeat("private data", 100)))
+            ' A second name for the same file shows what became of its old bytes.
+            Dim other = target & ".link"
+            Process.Start("ln", """" & target & """ """ & other & """").WaitForExit()
+            DeleteAFile(run, target)
+            Assert.False(File.Exists(target))
+            Assert.True(New FileInfo(other).Length >= 1200)
+            Assert.DoesNotContain("private data", File.ReadAllText(other))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AnsweringNoKeepsTheFileAndReturnsToTheMenu()
         Using run As New Session()
             Dim target = run.MakeFile("secret.txt")

@@ -18,4 +18,20 @@ Public Class DeleteFolderTests
             Assert.Contains("Folder Permanantly Deleted", run.Messages)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub ADeclinedFolderIsLeftOutOfLaterCleanerScans()
+        Using run As New Session()
+            Dim kept = run.MakeFile("Photos/a.jpg")
+            run.Answer = DialogResult.No
+            run.ClickTile(run.Form.Panel2)
+            run.Form.FolderBrowserDialog1.SelectedPath = Path.GetDirectoryName(kept)
+            run.Form.Button7.PerformClick()
+            run.Answer = DialogResult.Yes
+            run.ClickTile(run.Form.Panel3)
+            run.Form.Button4.PerformClick()
+            run.Form.Button11.PerformClick()
+            Assert.True(File.Exists(kept))
+        End Using
+    End Sub
 End Class
