@@ -518,9 +518,9 @@ Public Class Form1
 
     Private Function SearchFiles(ByVal path As String, ByVal pattern As String) As String()
         Dim found As New List(Of String)(Directory.GetFiles(path, pattern))
-        For Each folder In SearchDirectories(path, "*")
+        For Each folder In Directory.GetDirectories(path)
             Try
-                found.AddRange(Directory.GetFiles(folder, pattern))
+                found.AddRange(SearchFiles(folder, pattern))
             Catch
             End Try
         Next
