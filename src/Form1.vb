@@ -377,7 +377,7 @@ Public Class Form1
     End Sub
     ''' <summary>
     ''' Deletes every file listed in List1. Each step moves the selection forward one place. That
-    ''' fires ListBox1_SelectedIndexChanged, which does the actual overwrite, delete and rescan.
+    ''' fires List1_SelectedIndexChanged, which does the actual overwrite, delete and rescan.
     ''' </summary>
     Private Sub Delete_list()
         Deleting = True
@@ -409,7 +409,7 @@ Public Class Form1
     ''' Selecting a List1 item deletes that file at once, with no confirmation. This is what lets
     ''' users delete single entries by clicking them, and what drives Delete_list.
     ''' </summary>
-    Private Sub ListBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles List1.SelectedIndexChanged
+    Private Sub List1_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles List1.SelectedIndexChanged
         Try
 
             ' HD_Delete_File reads its target from TextBox1, so the path must be stored there
@@ -901,7 +901,7 @@ Public Class Form1
             End Try
             Try
                 ' TextBox1 is used as scratch space for the directory path.
-                ' ListBox1_SelectedIndexChanged overwrites and clears it around each deletion.
+                ' List1_SelectedIndexChanged overwrites and clears it around each deletion.
                 TextBox1.Text = List2.SelectedItem
                 List1.Items.AddRange(SearchFiles(TextBox1.Text, "*.*"))
             Catch ex As Exception
